@@ -1,0 +1,80 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chk_VolumeNegative As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox_Midi As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_FirstKeySlot As System.Windows.Forms.Label
+    Friend WithEvents txt_OutMidiChannel As MyTextBox
+    Friend WithEvents cmb_OutputDevice As MyComboBox
+    Friend WithEvents SliderVol As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelVol As System.Windows.Forms.Label
+    Friend WithEvents LabelPitch As System.Windows.Forms.Label
+    Friend WithEvents cmb_PlayEffects As MyComboBox
+    Friend WithEvents Menu_Help_ProgramHelp_ESP As System.Windows.Forms.ToolStripMenuItem
+
+    Private WithEvents TabPage_VisualTuner As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
+    Friend WithEvents pbox_Tuner1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbox_Tuner2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+
+    Private WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Private WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Private WithEvents Label35 As System.Windows.Forms.Label
+    Private WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Private WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Private WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Private WithEvents Label41 As System.Windows.Forms.Label
+    Private WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Private WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Private WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Private WithEvents Label56 As System.Windows.Forms.Label
+    Private WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Private WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Private WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Private WithEvents Label57 As System.Windows.Forms.Label
+    Private WithEvents Label58 As System.Windows.Forms.Label
+    Private WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Private WithEvents TrackBar3 As System.Windows.Forms.TrackBar
+    Private WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Private WithEvents TrackBar4 As System.Windows.Forms.TrackBar
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Private WithEvents Label59 As System.Windows.Forms.Label
+    Private WithEvents Label60 As System.Windows.Forms.Label
+    Private WithEvents Label61 As System.Windows.Forms.Label
+    Private WithEvents Label62 As System.Windows.Forms.Label
+    Private WithEvents TrackBar5 As System.Windows.Forms.TrackBar
+    Private WithEvents TrackBar6 As System.Windows.Forms.TrackBar
+    Private WithEvents TrackBar7 As System.Windows.Forms.TrackBar
+    Private WithEvents TrackBar8 As System.Windows.Forms.TrackBar
+    Private WithEvents Label63 As System.Windows.Forms.Label
+    Private WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Private WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Private WithEvents Label64 As System.Windows.Forms.Label
+    Private WithEvents Label65 As System.Windows.Forms.Label
+    Private WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Private WithEvents Label66 As System.Windows.Forms.Label
+    Private WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Private WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Private WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Private WithEvents Label67 As System.Windows.Forms.Label
+    Private WithEvents TrackBar9 As System.Windows.Forms.TrackBar
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Private WithEvents Label68 As System.Windows.Forms.Label
+    Private WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Private WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Private WithEvents Label69 As System.Windows.Forms.Label
+    Private WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Private WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Private WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Private WithEvents Label70 As System.Windows.Forms.Label
+    Private WithEvents TrackBar10 As System.Windows.Forms.TrackBar
+
+End Class
