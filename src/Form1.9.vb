@@ -534,8 +534,8 @@ Partial Public Class Form1
             Dim NoteID = CType(NormalizedValue * (EnabledNotesCount - 1), Int32)
             ' Small negative inputs still round to 0. For example, -0.1 with 4 notes gives -0.3
             ' and returns the lowest note; -1 comes back only once the product goes below -0.5.
-            If NoteID < 0 Then
-                '-----------------------------------------------------------------  Less than zero
+            If NoteID < 0 OrElse NoteID >= EnabledNotesCount Then
+                '-----------------------------------------------------------------  Less than zero, or no enabled note
                 Return -1
             Else
                 '-----------------------------------------------------------------  Enabled note
