@@ -82,8 +82,9 @@ Partial Public Class Form1
 
         FillSliderIndicator(SliderVol, SliderVolume_Value, Color.Orange, Color.Black)
         FillSliderIndicator(SliderPitch, SliderPitch_Value, Color.LightGreen, Color.Black)
-        Tuner1.Draw(Tuner1_Value)
-        Tuner2.Draw(Tuner2_Value)
+        ' pbox_Tuner1 is the bar labelled "Unassisted", pbox_Tuner2 the one labelled "Assisted"
+        Tuner1.Draw(Tuner2_Value)
+        Tuner2.Draw(Tuner1_Value)
         If TunerNote <> TunerNote_Old Then
             TunerNote_Old = TunerNote
             Label_TunerNote.Text = NoteNames(TunerNote Mod 12)

@@ -79,7 +79,7 @@ Public Class JobTests
             Assert.Equal(Color.Black.ToArgb, pitch.GetPixel(pitch.Width * 7 \ 10, 1).ToArgb)
             ' 0.6 of 87 steps is 52.2: the unassisted bar stands 0.2 right of the centre
             Assert.Equal(0.7F, CSng(t.Member("Tuner2_Value")), 3)
-            Assert.NotNull(f.pbox_Tuner2.Image)
+            Assert.NotNull(f.pbox_Tuner1.Image)
         End Using
     End Sub
 
