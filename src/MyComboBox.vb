@@ -14,11 +14,9 @@ Public Class MyComboBox
     Public Property DropDown_ForeColor As Color = SystemColors.WindowText
     Public Property DropDown_BackSelected As Color = SystemColors.Highlight
     Public Property DropDown_ForeSelected As Color = SystemColors.HighlightText
-    ' The arrow button and the border of the drop-down list are drawn by the system: these colours
-    ' are kept for the designer and not painted.
-    Public Property DropDown_BorderColor As Color = Color.Empty
-    Public Property ArrowColor As Color = Color.Empty
-    Public Property ArrowButtonColor As Color = Color.Empty
+    Public Property DropDown_BorderColor As Color = Color.Transparent
+    Public Property ArrowColor As Color = Color.Transparent
+    Public Property ArrowButtonColor As Color = Color.Transparent
     Public Property TextPosition As Integer
     Public Property BorderColor As Color = Color.Transparent
     Public Property BorderSize As Integer
@@ -49,7 +47,30 @@ Public Class MyComboBox
         If e.Index >= 0 Then
             TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), Font, New Point(e.Bounds.X + TextPosition, e.Bounds.Y), fore)
         End If
+        ' The border of the drop-down list: the outer edges of its items
+        If (e.State And DrawItemState.ComboBoxEdit) = 0 Then
+            Dim r As Rectangle = e.Bounds
+            Using p As New Pen(DropDown_BorderColor)
+                e.Graphics.DrawLine(p, r.Left, r.Top, r.Left, r.Bottom - 1)
+                e.Graphics.DrawLine(p, r.Right - 1, r.Top, r.Right - 1, r.Bottom - 1)
+                If e.Index = 0 Then e.Graphics.DrawLine(p, r.Left, r.Top, r.Right - 1, r.Top)
+                If e.Index = Items.Count - 1 Then e.Graphics.DrawLine(p, r.Left, r.Bottom - 1, r.Right - 1, r.Bottom - 1)
+            End Using
+        End If
         MyBase.OnDrawItem(e)
+    End Sub
+
+    ' The arrow button is drawn by the system: its colours are painted over it afterwards
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        MyBase.WndProc(m)
+        If m.Msg <> &HF OrElse Not IsHandleCreated Then Exit Sub ' WM_PAINT
+        Dim w As Integer = SystemInformation.VerticalScrollBarWidth
+        Dim cx As Integer = ClientSize.Width - w \ 2
+        Dim cy As Integer = ClientSize.Height \ 2
+        Using g As Graphics = CreateGraphics(), b As New SolidBrush(ArrowButtonColor), a As New SolidBrush(ArrowColor)
+            g.FillRectangle(b, ClientSize.Width - w, 0, w, ClientSize.Height)
+            g.FillPolygon(a, {New Point(cx - 3, cy - 1), New Point(cx + 4, cy - 1), New Point(cx, cy + 3)})
+        End Using
     End Sub
 
     Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)

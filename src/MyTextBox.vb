@@ -12,7 +12,6 @@ Public Class MyTextBox
     Private _RectangleColor As Color = Color.Transparent
     Private _RectangleStyle As ButtonBorderStyle = ButtonBorderStyle.Solid
     Private _ShadowColor As Color = Color.Transparent
-    Private _BackColor_Over As Color = Color.Empty
     Private BackColor_Normal As Color
     Private DragStartY As Integer
     Private DragStartValue As Double
@@ -24,6 +23,7 @@ Public Class MyTextBox
     Public Property SuppressZeros As Boolean
     Public Property Increment As Double
     Public Property ArrowsIncrement As Double
+    Public Property BackColor_Over As Color = Color.Empty
 
     Public Property NumericValue As Double
         Get
@@ -48,15 +48,6 @@ Public Class MyTextBox
         End Get
         Set(ByVal value As Long)
             NumericValue = value
-        End Set
-    End Property
-
-    Public Property BackColor_Over As Color
-        Get
-            Return _BackColor_Over
-        End Get
-        Set(ByVal value As Color)
-            _BackColor_Over = value
         End Set
     End Property
 
