@@ -54,7 +54,9 @@ Partial Public Class Form1
         VolumeNegative = chk_VolumeNegative.Checked
         TriggerLevel = CInt(txt_TriggerLevel.NumericValueInteger)
         PlayerType = cmb_PlayerType.SelectedIndex
-        ' The box shows the channels 1 to 16, the MIDI calls take 0 to 15
+        ' The box shows the channels 1 to 16, the MIDI calls take 0 to 15; a note's note off goes
+        ' on the channel of its note on
+        If CInt(txt_OutMidiChannel.NumericValueInteger) - 1 <> OutMidiChannel Then ReleaseAllNotes()
         OutMidiChannel = CInt(txt_OutMidiChannel.NumericValueInteger) - 1
         PollingTime = CInt(txt_PollingTime.NumericValueInteger)
         Timer1.Interval = PollingTime
@@ -138,6 +140,8 @@ Partial Public Class Form1
     Private Sub cmb_OutputDevice_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmb_OutputDevice.SelectedIndexChanged
         ' Skips the refill of the list, which keeps the device that is open
         If cmb_OutputDevice.SelectedIndex < 0 OrElse cmb_OutputDevice.SelectedIndex = OutputDeviceID Then Exit Sub
+        ' A note's note off goes to the device of its note on
+        ReleaseAllNotes()
         If MidiOutDevice IsNot Nothing Then MidiOutDevice.Close()
         OutputDeviceID = cmb_OutputDevice.SelectedIndex
         MidiOutDevice = New OutputDevice(OutputDeviceID)

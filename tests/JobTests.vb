@@ -98,6 +98,26 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub J5_NoteOffGoesToTheDeviceAndChannelOfItsNoteOn()
+        Using t As New OpenForm
+            Dim f As Form1 = t.Form
+            t.Pluck(504, 505, 500)
+            f.cmb_OutputDevice.SelectedIndex = 0
+            Dim out As String = t.TakeOutput()
+            Assert.Contains("Synthesizer: note off 65", out)
+            Assert.DoesNotContain("note off channel", out)
+            f.txt_OutMidiChannel.NumericValue = 5
+            t.Pluck(504, 505, 600)
+            Assert.Contains("note on channel 4 note 73", t.TakeOutput())
+            f.txt_OutMidiChannel.NumericValue = 15
+            t.Tick()
+            out = t.TakeOutput()
+            Assert.Contains("note off channel 4 note 73", out)
+            Assert.DoesNotContain("channel 14", out)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J6_PlayerOrEffectDropDownReleasesTheSoundingNotes()
         Using t As New OpenForm
             Dim f As Form1 = t.Form
