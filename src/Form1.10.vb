@@ -73,6 +73,7 @@ Partial Public Class Form1
             Dim brush As New LinearGradientBrush(bounds, Color.Gold, Color.FromArgb(250, 250, 250), LinearGradientMode.Vertical)
             e.Graphics.FillRectangle(brush, bounds)
             e.Graphics.DrawRectangle(Pens.Orange, bounds)
+            brush.Dispose()
          Else
             MyBase.OnRenderButtonBackground(e)
          End If
@@ -154,9 +155,10 @@ Module Module_FillBars
       If value > 1 Then value = 1
       ' For W = 200 and value 0.3, 60 pixels get c1 and the other 140 get c2.
       Dim WW As Integer = CInt(value * W)
-      Dim g As Graphics = Graphics.FromImage(pbox.Image)
-      g.FillRectangle(New SolidBrush(c1), 0, 0, WW, H)
-      g.FillRectangle(New SolidBrush(c2), WW, 0, W - WW, H)
+      Using g As Graphics = Graphics.FromImage(pbox.Image), b1 As New SolidBrush(c1), b2 As New SolidBrush(c2)
+         g.FillRectangle(b1, 0, 0, WW, H)
+         g.FillRectangle(b2, WW, 0, W - WW, H)
+      End Using
       pbox.Invalidate()
    End Sub
 End Module

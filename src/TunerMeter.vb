@@ -27,11 +27,14 @@ Friend Class TunerMeter
     oldvalue = value
 
     ' The gradient is laid over the client rectangle, so a resize needs a new bitmap, graphics and
-    ' brushes.
+    ' brushes; the old ones are disposed.
     If pbox.Image Is Nothing OrElse w <> pbox.ClientSize.Width OrElse h <> pbox.ClientSize.Height Then
+      If g IsNot Nothing Then g.Dispose() : b1.Dispose() : b2.Dispose()
       w = pbox.ClientSize.Width
       h = pbox.ClientSize.Height
+      Dim oldImage As Image = pbox.Image
       pbox.Image = New Bitmap(w, h)
+      If oldImage IsNot Nothing Then oldImage.Dispose()
       g = Graphics.FromImage(pbox.Image)
       b1 = CreateFillBrush(pbox)
       b2 = New SolidBrush(pbox.BackColor)
