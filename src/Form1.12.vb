@@ -22,13 +22,13 @@ Partial Public Class Form1
         ' Every note is enabled until a chord is chosen
         Synth_SetBaseNoteAndChord(0, Chords.AllNotes)
         ' The synthesizer controls in TabIndex order: the order of the values of a voice
-        _controls = New Control() {amplitudeTrackBar, polyphonyCheckBox, portamentoTimeTrackBar, pitchBendRangeNnumericUpDown,
+        _controls = New Control() {amplitudeTrackBar, polyphonyCheckBox, portamentoTimeTrackBar, pitchBendRangeNumericUpDown,
             osc1WaveComboBox, osc1LevelTrackBar, osc1TransposeNumericUpDown, osc1DetuneNumericUpDown, osc1PolarityCheckBox, osc1PortamentoCheckBox,
             osc1FMSourceComboBox, osc1FMLevelTrackBar, osc1FMPolarityCheckBox,
             osc2WaveComboBox, osc2LevelTrackBar, osc2TransposeNumericUpDown, osc2DetuneNumericUpDown, osc2PolarityCheckBox, osc2PortamentoCheckBox,
             osc2FMSourceComboBox, osc2FMLevelTrackBar, osc2FMPolarityCheckBox,
             filterTypeComboBox, filterFrequencyTrackBar, filterResonanceTrackBar, filterTrackingTrackBar, filterDriveLevelTrackBar,
-            filterEnv2FMLevelTrackBar, filterEnv2PolarityCheckBox, filterLfo2FMLeveltrackBar, filterLfo2FMPolarityCheckBox,
+            filterEnv2FMLevelTrackBar, filterEnv2PolarityCheckBox, filterLfo2FMLevelTrackBar, filterLfo2FMPolarityCheckBox,
             env1LegatoCheckBox, env1AttackTrackBar, env1DecayTrackBar, env1SustainTrackBar, env1ReleaseTrackBar, env1VelocityTrackBar,
             lfo1ModWheelCheckBox, lfo1ShapeComboBox, lfo1SpeedTrackBar, lfo1DelayTrackBar,
             env2LegatoCheckBox, env2AttackTrackBar, env2DecayTrackBar, env2SustainTrackBar, env2ReleaseTrackBar, env2VelocityTrackBar,

@@ -37,7 +37,7 @@ Partial Class Form1
     Private WithEvents filterDriveLevelTrackBar As System.Windows.Forms.TrackBar
     Private WithEvents groupBox9 As System.Windows.Forms.GroupBox
     Private WithEvents filterLfo2FMPolarityCheckBox As System.Windows.Forms.CheckBox
-    Private WithEvents filterLfo2FMLeveltrackBar As System.Windows.Forms.TrackBar
+    Private WithEvents filterLfo2FMLevelTrackBar As System.Windows.Forms.TrackBar
     Private WithEvents label34 As System.Windows.Forms.Label
     Private WithEvents filterEnv2PolarityCheckBox As System.Windows.Forms.CheckBox
     Private WithEvents filterEnv2FMLevelTrackBar As System.Windows.Forms.TrackBar

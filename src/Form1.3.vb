@@ -19,7 +19,7 @@ Partial Public Class Form1
         Me.Label55 = New System.Windows.Forms.Label
         Me.Label54 = New System.Windows.Forms.Label
         Me.groupBox15 = New System.Windows.Forms.GroupBox
-        Me.pitchBendRangeNnumericUpDown = New System.Windows.Forms.NumericUpDown
+        Me.pitchBendRangeNumericUpDown = New System.Windows.Forms.NumericUpDown
         Me.label36 = New System.Windows.Forms.Label
         Me.groupBox13 = New System.Windows.Forms.GroupBox
         Me.polyphonyCheckBox = New System.Windows.Forms.CheckBox
@@ -33,7 +33,7 @@ Partial Public Class Form1
         Me.filterEnv2PolarityCheckBox = New System.Windows.Forms.CheckBox
         Me.filterEnv2FMLevelTrackBar = New System.Windows.Forms.TrackBar
         Me.filterLfo2FMPolarityCheckBox = New System.Windows.Forms.CheckBox
-        Me.filterLfo2FMLeveltrackBar = New System.Windows.Forms.TrackBar
+        Me.filterLfo2FMLevelTrackBar = New System.Windows.Forms.TrackBar
         Me.GroupBox20 = New System.Windows.Forms.GroupBox
         Me.label38 = New System.Windows.Forms.Label
         Me.label32 = New System.Windows.Forms.Label
@@ -390,14 +390,14 @@ Partial Public Class Form1
         CType(Me.PBox_VuLeft, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PBox_VuRight, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.groupBox15.SuspendLayout()
-        CType(Me.pitchBendRangeNnumericUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pitchBendRangeNumericUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.groupBox13.SuspendLayout()
         Me.groupBox10.SuspendLayout()
         CType(Me.portamentoTimeTrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage_Oscillators.SuspendLayout()
         Me.groupBox9.SuspendLayout()
         CType(Me.filterEnv2FMLevelTrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.filterLfo2FMLeveltrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.filterLfo2FMLevelTrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox20.SuspendLayout()
         CType(Me.filterFrequencyTrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.filterResonanceTrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -638,7 +638,7 @@ Partial Public Class Form1
         '
         'groupBox15
         '
-        Me.groupBox15.Controls.Add(Me.pitchBendRangeNnumericUpDown)
+        Me.groupBox15.Controls.Add(Me.pitchBendRangeNumericUpDown)
         Me.groupBox15.Controls.Add(Me.label36)
         Me.groupBox15.Location = New System.Drawing.Point(7, 249)
         Me.groupBox15.Name = "groupBox15"
@@ -647,15 +647,15 @@ Partial Public Class Form1
         Me.groupBox15.TabStop = False
         Me.groupBox15.Text = "Pitch Bend"
         '
-        'pitchBendRangeNnumericUpDown
+        'pitchBendRangeNumericUpDown
         '
-        Me.pitchBendRangeNnumericUpDown.Location = New System.Drawing.Point(120, 18)
-        Me.pitchBendRangeNnumericUpDown.Maximum = New Decimal(New Integer() {48, 0, 0, 0})
-        Me.pitchBendRangeNnumericUpDown.Name = "pitchBendRangeNnumericUpDown"
-        Me.pitchBendRangeNnumericUpDown.Size = New System.Drawing.Size(50, 20)
-        Me.pitchBendRangeNnumericUpDown.TabIndex = 303
-        Me.pitchBendRangeNnumericUpDown.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.pitchBendRangeNnumericUpDown.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.pitchBendRangeNumericUpDown.Location = New System.Drawing.Point(120, 18)
+        Me.pitchBendRangeNumericUpDown.Maximum = New Decimal(New Integer() {48, 0, 0, 0})
+        Me.pitchBendRangeNumericUpDown.Name = "pitchBendRangeNumericUpDown"
+        Me.pitchBendRangeNumericUpDown.Size = New System.Drawing.Size(50, 20)
+        Me.pitchBendRangeNumericUpDown.TabIndex = 303
+        Me.pitchBendRangeNumericUpDown.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.pitchBendRangeNumericUpDown.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'label36
         '
@@ -748,7 +748,7 @@ Partial Public Class Form1
         Me.groupBox9.Controls.Add(Me.filterEnv2PolarityCheckBox)
         Me.groupBox9.Controls.Add(Me.filterEnv2FMLevelTrackBar)
         Me.groupBox9.Controls.Add(Me.filterLfo2FMPolarityCheckBox)
-        Me.groupBox9.Controls.Add(Me.filterLfo2FMLeveltrackBar)
+        Me.groupBox9.Controls.Add(Me.filterLfo2FMLevelTrackBar)
         Me.groupBox9.Location = New System.Drawing.Point(324, 184)
         Me.groupBox9.Name = "groupBox9"
         Me.groupBox9.Size = New System.Drawing.Size(150, 110)
@@ -811,17 +811,17 @@ Partial Public Class Form1
         Me.filterLfo2FMPolarityCheckBox.Text = "Neg."
         Me.filterLfo2FMPolarityCheckBox.UseVisualStyleBackColor = True
         '
-        'filterLfo2FMLeveltrackBar
+        'filterLfo2FMLevelTrackBar
         '
-        Me.filterLfo2FMLeveltrackBar.AccessibleName = "Lfo 2 Filter Frequency Modulation Level Track Bar"
-        Me.filterLfo2FMLeveltrackBar.AutoSize = False
-        Me.filterLfo2FMLeveltrackBar.Location = New System.Drawing.Point(39, 59)
-        Me.filterLfo2FMLeveltrackBar.Maximum = 100
-        Me.filterLfo2FMLeveltrackBar.Name = "filterLfo2FMLeveltrackBar"
-        Me.filterLfo2FMLeveltrackBar.Size = New System.Drawing.Size(110, 30)
-        Me.filterLfo2FMLeveltrackBar.TabIndex = 333
-        Me.filterLfo2FMLeveltrackBar.TickFrequency = 10
-        Me.filterLfo2FMLeveltrackBar.TickStyle = System.Windows.Forms.TickStyle.TopLeft
+        Me.filterLfo2FMLevelTrackBar.AccessibleName = "Lfo 2 Filter Frequency Modulation Level Track Bar"
+        Me.filterLfo2FMLevelTrackBar.AutoSize = False
+        Me.filterLfo2FMLevelTrackBar.Location = New System.Drawing.Point(39, 59)
+        Me.filterLfo2FMLevelTrackBar.Maximum = 100
+        Me.filterLfo2FMLevelTrackBar.Name = "filterLfo2FMLevelTrackBar"
+        Me.filterLfo2FMLevelTrackBar.Size = New System.Drawing.Size(110, 30)
+        Me.filterLfo2FMLevelTrackBar.TabIndex = 333
+        Me.filterLfo2FMLevelTrackBar.TickFrequency = 10
+        Me.filterLfo2FMLevelTrackBar.TickStyle = System.Windows.Forms.TickStyle.TopLeft
         '
         'GroupBox20
         '

@@ -54,7 +54,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Value is a Decimal and must lie within Minimum..Maximum, or setting it throws.
     ''' </summary>
-    Private WithEvents pitchBendRangeNnumericUpDown As NumericUpDown
+    Private WithEvents pitchBendRangeNumericUpDown As NumericUpDown
     Private WithEvents label36 As Label
     Private WithEvents groupBox13 As GroupBox
     Private WithEvents polyphonyCheckBox As CheckBox

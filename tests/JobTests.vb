@@ -148,7 +148,7 @@ Public Class JobTests
             Assert.Equal(80, amplitude.Value)
             Assert.True(mono.Checked)
             Assert.Equal(20, portamento.Value)
-            Assert.Equal(24D, CType(t.Member("pitchBendRangeNnumericUpDown"), NumericUpDown).Value)
+            Assert.Equal(24D, CType(t.Member("pitchBendRangeNumericUpDown"), NumericUpDown).Value)
         End Using
     End Sub
 
