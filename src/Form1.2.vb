@@ -50,7 +50,7 @@ Partial Public Class Form1
 
 
     ' Was altered respect last saved version
-    Private BankModifyed As Boolean = False
+    Private BankModified As Boolean = False
 
     Public Sub New()
         InitializeComponent()
