@@ -103,7 +103,7 @@ Partial Public Class Form1
         '
         Me.GroupBox_Midi.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(170, Byte), Integer))
         Me.GroupBox_Midi.Controls.Add(Me.cmb_OutputDevice)
-        Me.GroupBox_Midi.Controls.Add(Me.Label_FirstKeySlot)
+        Me.GroupBox_Midi.Controls.Add(Me.Label_OutMidiChannel)
         Me.GroupBox_Midi.Controls.Add(Me.txt_OutMidiChannel)
         Me.GroupBox_Midi.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox_Midi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -114,15 +114,15 @@ Partial Public Class Form1
         Me.GroupBox_Midi.TabStop = False
         Me.GroupBox_Midi.Text = "MIDI out"
         '
-        'Label_FirstKeySlot
+        'Label_OutMidiChannel
         '
-        Me.Label_FirstKeySlot.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label_FirstKeySlot.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label_FirstKeySlot.Location = New System.Drawing.Point(8, 39)
-        Me.Label_FirstKeySlot.Name = "Label_FirstKeySlot"
-        Me.Label_FirstKeySlot.Size = New System.Drawing.Size(74, 13)
-        Me.Label_FirstKeySlot.TabIndex = 202
-        Me.Label_FirstKeySlot.Text = "Channel"
+        Me.Label_OutMidiChannel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label_OutMidiChannel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label_OutMidiChannel.Location = New System.Drawing.Point(8, 39)
+        Me.Label_OutMidiChannel.Name = "Label_OutMidiChannel"
+        Me.Label_OutMidiChannel.Size = New System.Drawing.Size(74, 13)
+        Me.Label_OutMidiChannel.TabIndex = 202
+        Me.Label_OutMidiChannel.Text = "Channel"
         '
         'txt_OutMidiChannel
         '

@@ -238,7 +238,7 @@ Partial Public Class Form1
         Me.ListBox_Programs = New System.Windows.Forms.ListBox
         Me.SliderPitch = New System.Windows.Forms.PictureBox
         Me.GroupBox_Midi = New System.Windows.Forms.GroupBox
-        Me.Label_FirstKeySlot = New System.Windows.Forms.Label
+        Me.Label_OutMidiChannel = New System.Windows.Forms.Label
         Me.txt_OutMidiChannel = New LantaZa.MyTextBox
         Me.cmb_OutputDevice = New LantaZa.MyComboBox
         Me.SliderVol = New System.Windows.Forms.PictureBox

@@ -3,7 +3,7 @@ Partial Class Form1
 
     Friend WithEvents chk_VolumeNegative As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox_Midi As System.Windows.Forms.GroupBox
-    Friend WithEvents Label_FirstKeySlot As System.Windows.Forms.Label
+    Friend WithEvents Label_OutMidiChannel As System.Windows.Forms.Label
     Friend WithEvents txt_OutMidiChannel As MyTextBox
     Friend WithEvents cmb_OutputDevice As MyComboBox
     Friend WithEvents SliderVol As System.Windows.Forms.PictureBox
