@@ -465,7 +465,7 @@ Partial Public Class Form1
                 ChordNotes = {0, 2, 4, 8, 10}
 
             Case Form1.Chords.Diminished                    ' Diminished Triad
-                ChordNotes = {0, 3, 3 + 3}
+                ChordNotes = {0, 3, 6}
             Case Form1.Chords.Diminished6                   ' Diminished Sixth 
                 ChordNotes = {0, 3, 6, 9}
             Case Form1.Chords.Diminished7                   ' Diminished Seventh 
