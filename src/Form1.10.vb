@@ -34,7 +34,7 @@ Partial Public Class Form1
             ' The range is converted to Integer, so with Minimum 1, Maximum 11 and value 0.5 the
             ' result is 6.
             Dim rng As Integer = CInt(n.Maximum - n.Minimum)
-            n.Value = CDec(rng * value + CSng(n.Minimum))
+            n.Value = CDec(rng * value + n.Minimum)
          Else
             If TypeOf c Is CheckBox Then
                Dim chb As CheckBox = DirectCast(c, CheckBox)
@@ -47,10 +47,9 @@ Partial Public Class Form1
             Else
                If TypeOf c Is ComboBox Then
                   Dim co As ComboBox = DirectCast(c, ComboBox)
-                  Dim itemscount As Integer = co.Items.Count
                   ' Math.Round rounds halves to even: 5 items at 0.6 gives round(2.4) = 2, and 3
                   ' items at 0.25 gives round(0.5) = 0.
-                  co.SelectedIndex = CInt(Math.Round((itemscount - 1) * value))
+                  co.SelectedIndex = CInt(Math.Round((co.Items.Count - 1) * value))
                End If
             End If
          End If

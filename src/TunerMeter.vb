@@ -42,7 +42,7 @@ Friend Class TunerMeter
     ' Value 0..1 maps to pixel 0..w; for w = 200 and value 0.25, index = 50, left of centre 100,
     ' so the bar grows left.
     Dim index As Integer = CInt(value * w)
-    Dim center As Integer = CInt(CSng(w / 2.0F))
+    Dim center As Integer = CInt(w / 2.0F)
     If index < center Then
       g.FillRectangle(b2, 0, 0, index, h)
       g.FillRectangle(b1, index, 0, center, h)
